@@ -10,7 +10,7 @@ Public Class MenuTests
             Return MainForm
         End Function
 
-        Function Shutdown() As ApplicationServices.ShutdownMode
+        Function ShutdownRule() As ApplicationServices.ShutdownMode
             Return ShutdownStyle
         End Function
     End Class
@@ -20,7 +20,7 @@ Public Class MenuTests
         Dim program As New Program()
         Dim menu = program.CreateMainForm()
         ' Every screen closes itself after showing the next, the menu included.
-        Assert.Equal(ApplicationServices.ShutdownMode.AfterAllFormsClose, program.Shutdown())
+        Assert.Equal(ApplicationServices.ShutdownMode.AfterAllFormsClose, program.ShutdownRule())
         Assert.Same(MyProject.Forms.Form1, menu)
         menu.Show()
         Assert.Equal({"Work Site", "Sandbox", "Credits"}, {"btn_Work_Site", "btn_Sandbox", "btn_Credits"}.Select(Function(n) Ctl(Of Label)(menu, n)).Where(Function(l) l.Visible).Select(Function(l) l.Text))
