@@ -46,7 +46,7 @@ Public Class MenuTests
     Public Sub GoToWork_OpensItsWorkSiteAndClosesTheOrder(ByVal n As Integer)
         Dim order = Show("Work_Order_" & n)
         Raise(Ctl(Of Label)(order, "btn_gotowork"), "OnClick")
-        Assert.Equal("Work_Site_" & n, Open(GetType(Form1).Assembly.GetType("Block_Builder.Work_Site_" & n)).Name)
+        Assert.True(Application.OpenForms("Work_Site_" & n).Visible)
         Assert.True(order.IsDisposed)
     End Sub
 

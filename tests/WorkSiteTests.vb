@@ -10,6 +10,11 @@ Public Class WorkSiteTests
         Return block.Name.Split("_"c)(1)
     End Function
 
+    ''' <summary>The centre pixel of the colour's coloured-block image.</summary>
+    Private Shared Function Coloured(ByVal colour As String) As Integer
+        Return Resource("Block_" & colour & "_Colored")
+    End Function
+
     Private Shared Sub Choose(ByVal site As Form, ByVal item As String)
         Dim list = Ctl(Of ListBox)(site, "lb_Blocks")
         list.SelectedIndex = list.Items.IndexOf(item)
@@ -42,9 +47,9 @@ Public Class WorkSiteTests
         Open(GetType(Try_Again)).Close()
 
         Choose(site, Colour(chosen(0)))
-        Assert.Equal(Resource("Block_" & Colour(chosen(0)) & "_Colored"), Pixel(brush.BackgroundImage))
+        Assert.Equal(Coloured(Colour(chosen(0))), Pixel(brush.BackgroundImage))
         Hit(site, chosen(0))
-        Assert.Equal(Resource("Block_" & Colour(chosen(0)) & "_Colored"), Pixel(chosen(0).BackgroundImage))
+        Assert.Equal(Coloured(Colour(chosen(0))), Pixel(chosen(0).BackgroundImage))
         Assert.Null(Open(GetType(Try_Again)))
 
         ' A block of another colour.
@@ -56,10 +61,10 @@ Public Class WorkSiteTests
 
         ' The heading row keeps the last colour.
         Dim shown = brush.BackgroundImage
-        Choose(site, Ctl(Of ListBox)(site, "lb_Blocks").Items(0).ToString())
+        Ctl(Of ListBox)(site, "lb_Blocks").SelectedIndex = 0
         Assert.Same(shown, brush.BackgroundImage)
         Hit(site, chosen(1))
-        Assert.Equal(Resource("Block_" & Colour(chosen(1)) & "_Colored"), Pixel(chosen(1).BackgroundImage))
+        Assert.Equal(Coloured(Colour(chosen(1))), Pixel(chosen(1).BackgroundImage))
         Assert.Null(Open(GetType(Try_Again)))
     End Sub
 
@@ -80,7 +85,7 @@ Public Class WorkSiteTests
         For Each block In all.Take(count - 1)
             Choose(site, Colour(block))
             Hit(site, block)
-            Assert.Equal(Resource("Block_" & Colour(block) & "_Colored"), Pixel(block.BackgroundImage))
+            Assert.Equal(Coloured(Colour(block)), Pixel(block.BackgroundImage))
         Next
         Assert.False(site.IsDisposed)
         Assert.False(noticed)
