@@ -106,13 +106,14 @@ Public Class Work_Site_1
 
     ''' <summary>
     ''' Every block handler below follows this pattern, and only the flag for the block's own colour
-    ''' counts. On a match it swaps in the coloured image, plays the hammer sound, adds one to
-    ''' Correct and starts CorrectTimer. Any other flag, or no colour chosen yet, shows Try_Again
-    ''' and changes nothing else.
+    ''' counts. On a match it swaps in the coloured image, disables the block so that it counts
+    ''' once, plays the hammer sound, adds one to Correct and starts CorrectTimer. Any other flag,
+    ''' or no colour chosen yet, shows Try_Again and changes nothing else.
     ''' </summary>
     Private Sub pb_Yellow_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_1.Click
         If CaseYellow = True Then
             pb_Yellow_1.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             ' The completion check is not done here. It runs in CorrectTimer_Tick after this
             ' handler returns, and by then Correct already holds the new count.
@@ -125,6 +126,7 @@ Public Class Work_Site_1
     Private Sub pb_Yellow_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_2.Click
         If CaseYellow = True Then
             pb_Yellow_2.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -135,6 +137,7 @@ Public Class Work_Site_1
     Private Sub pb_Yellow_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_3.Click
         If CaseYellow = True Then
             pb_Yellow_3.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -145,6 +148,7 @@ Public Class Work_Site_1
     Private Sub pb_Yellow_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_4.Click
         If CaseYellow = True Then
             pb_Yellow_4.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -155,6 +159,7 @@ Public Class Work_Site_1
     Private Sub pb_Yellow_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_5.Click
         If CaseYellow = True Then
             pb_Yellow_5.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -165,6 +170,7 @@ Public Class Work_Site_1
     Private Sub pb_Yellow_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_6.Click
         If CaseYellow = True Then
             pb_Yellow_6.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -178,6 +184,7 @@ Public Class Work_Site_1
     Private Sub pb_Green_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_1.Click
         If CaseGreen = True Then
             pb_Green_1.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -188,6 +195,7 @@ Public Class Work_Site_1
     Private Sub pb_Blue_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Blue_1.Click
         If CaseBlue = True Then
             pb_Blue_1.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -198,6 +206,7 @@ Public Class Work_Site_1
     Private Sub pb_Blue_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Blue_2.Click
         If CaseBlue = True Then
             pb_Blue_2.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -208,6 +217,7 @@ Public Class Work_Site_1
     Private Sub pb_Blue_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Blue_3.Click
         If CaseBlue = True Then
             pb_Blue_3.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -218,6 +228,7 @@ Public Class Work_Site_1
     Private Sub pb_Purple_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_1.Click
         If CasePurple = True Then
             pb_Purple_1.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -228,6 +239,7 @@ Public Class Work_Site_1
     Private Sub pb_Purple_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_2.Click
         If CasePurple = True Then
             pb_Purple_2.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -238,6 +250,7 @@ Public Class Work_Site_1
     Private Sub pb_Purple_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_3.Click
         If CasePurple = True Then
             pb_Purple_3.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -248,6 +261,7 @@ Public Class Work_Site_1
     Private Sub pb_Purple_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_4.Click
         If CasePurple = True Then
             pb_Purple_4.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -261,6 +275,7 @@ Public Class Work_Site_1
     Private Sub pb_Red_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Red_1.Click
         If CaseRed = True Then
             pb_Red_1.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -271,6 +286,7 @@ Public Class Work_Site_1
     Private Sub pb_Red_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Red_2.Click
         If CaseRed = True Then
             pb_Red_2.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -281,6 +297,7 @@ Public Class Work_Site_1
     Private Sub pb_Red_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Red_3.Click
         If CaseRed = True Then
             pb_Red_3.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -291,6 +308,7 @@ Public Class Work_Site_1
     Private Sub pb_Red_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Red_4.Click
         If CaseRed = True Then
             pb_Red_4.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -301,6 +319,7 @@ Public Class Work_Site_1
     Private Sub pb_Red_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Red_5.Click
         If CaseRed = True Then
             pb_Red_5.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1

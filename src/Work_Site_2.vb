@@ -107,12 +107,14 @@ Public Class Work_Site_2
 
     ''' <summary>
     ''' Every block handler follows this pattern. If the flag matches the block's colour, it swaps
-    ''' in the coloured image, plays the hammering sound, starts CorrectTimer and adds one to
-    ''' Correct. Otherwise it shows the Try_Again form and changes nothing on this form.
+    ''' in the coloured image, disables the block so that it counts once, plays the hammering
+    ''' sound, starts CorrectTimer and adds one to Correct. Otherwise it shows the Try_Again form
+    ''' and changes nothing on this form.
     ''' </summary>
     Private Sub pb_Yellow_1_Click(sender As System.Object, e As System.EventArgs) Handles pb_Yellow_1.Click
         If (CaseYellow) Then
             pb_Yellow_1.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             ' Completion is not checked here. Starting the 1 ms CorrectTimer hands the check to
             ' CorrectTimer_Tick, which runs after this handler has returned.
@@ -133,6 +135,7 @@ Public Class Work_Site_2
     Private Sub pb_Yellow_2_Click(sender As System.Object, e As System.EventArgs) Handles pb_Yellow_2.Click
         If (CaseYellow) Then
             pb_Yellow_2.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -148,6 +151,7 @@ Public Class Work_Site_2
     Private Sub pb_Grey_1_Click(sender As System.Object, e As System.EventArgs) Handles pb_Grey_1.Click
         If (CaseGrey) Then
             pb_Grey_1.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -159,6 +163,7 @@ Public Class Work_Site_2
     Private Sub pb_Grey_2_Click(sender As System.Object, e As System.EventArgs) Handles pb_Grey_2.Click
         If (CaseGrey) Then
             pb_Grey_2.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -170,6 +175,7 @@ Public Class Work_Site_2
     Private Sub pb_Grey_3_Click(sender As System.Object, e As System.EventArgs) Handles pb_Grey_3.Click
         If (CaseGrey) Then
             pb_Grey_3.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -181,6 +187,7 @@ Public Class Work_Site_2
     Private Sub pb_Grey_4_Click(sender As System.Object, e As System.EventArgs) Handles pb_Grey_4.Click
         If (CaseGrey) Then
             pb_Grey_4.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -192,6 +199,7 @@ Public Class Work_Site_2
     Private Sub pb_Grey_5_Click(sender As System.Object, e As System.EventArgs) Handles pb_Grey_5.Click
         If (CaseGrey) Then
             pb_Grey_5.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -207,6 +215,7 @@ Public Class Work_Site_2
     Private Sub pb_Green_1_Click(sender As System.Object, e As System.EventArgs) Handles pb_Green_1.Click
         If (CaseGreen) Then
             pb_Green_1.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -218,6 +227,7 @@ Public Class Work_Site_2
     Private Sub pb_Green_2_Click(sender As System.Object, e As System.EventArgs) Handles pb_Green_2.Click
         If (CaseGreen) Then
             pb_Green_2.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -229,6 +239,7 @@ Public Class Work_Site_2
     Private Sub pb_Green_3_Click(sender As System.Object, e As System.EventArgs) Handles pb_Green_3.Click
         If (CaseGreen) Then
             pb_Green_3.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -240,6 +251,7 @@ Public Class Work_Site_2
     Private Sub pb_Green_4_Click(sender As System.Object, e As System.EventArgs) Handles pb_Green_4.Click
         If (CaseGreen) Then
             pb_Green_4.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -251,6 +263,7 @@ Public Class Work_Site_2
     Private Sub pb_Green_5_Click(sender As System.Object, e As System.EventArgs) Handles pb_Green_5.Click
         If (CaseGreen) Then
             pb_Green_5.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -267,6 +280,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_1_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_1.Click
         If (CaseBlue) Then
             pb_Blue_1.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -278,6 +292,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_2_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_2.Click
         If (CaseBlue) Then
             pb_Blue_2.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -289,6 +304,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_3_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_3.Click
         If (CaseBlue) Then
             pb_Blue_3.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -300,6 +316,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_4_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_4.Click
         If (CaseBlue) Then
             pb_Blue_4.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -311,6 +328,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_5_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_5.Click
         If (CaseBlue) Then
             pb_Blue_5.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -322,6 +340,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_6_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_6.Click
         If (CaseBlue) Then
             pb_Blue_6.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -333,6 +352,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_7_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_7.Click
         If (CaseBlue) Then
             pb_Blue_7.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -344,6 +364,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_8_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_8.Click
         If (CaseBlue) Then
             pb_Blue_8.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_8.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -355,6 +376,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_9_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_9.Click
         If (CaseBlue) Then
             pb_Blue_9.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_9.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -366,6 +388,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_10_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_10.Click
         If (CaseBlue) Then
             pb_Blue_10.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_10.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -377,6 +400,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_11_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_11.Click
         If (CaseBlue) Then
             pb_Blue_11.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_11.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -388,6 +412,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_12_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_12.Click
         If (CaseBlue) Then
             pb_Blue_12.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_12.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -399,6 +424,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_13_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_13.Click
         If (CaseBlue) Then
             pb_Blue_13.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_13.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -410,6 +436,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_14_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_14.Click
         If (CaseBlue) Then
             pb_Blue_14.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_14.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -421,6 +448,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_15_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_15.Click
         If (CaseBlue) Then
             pb_Blue_15.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_15.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -432,6 +460,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_16_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_16.Click
         If (CaseBlue) Then
             pb_Blue_16.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_16.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -443,6 +472,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_17_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_17.Click
         If (CaseBlue) Then
             pb_Blue_17.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_17.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -454,6 +484,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_18_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_18.Click
         If (CaseBlue) Then
             pb_Blue_18.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_18.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -465,6 +496,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_19_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_19.Click
         If (CaseBlue) Then
             pb_Blue_19.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_19.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -476,6 +508,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_20_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_20.Click
         If (CaseBlue) Then
             pb_Blue_20.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_20.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -490,6 +523,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_21_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_21.Click
         If (CaseBlue) Then
             pb_Blue_21.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_21.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -501,6 +535,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_22_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_22.Click
         If (CaseBlue) Then
             pb_Blue_22.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_22.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -512,6 +547,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_23_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_23.Click
         If (CaseBlue) Then
             pb_Blue_23.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_23.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -523,6 +559,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_24_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_24.Click
         If (CaseBlue) Then
             pb_Blue_24.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_24.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -534,6 +571,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_25_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_25.Click
         If (CaseBlue) Then
             pb_Blue_25.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_25.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -545,6 +583,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_26_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_26.Click
         If (CaseBlue) Then
             pb_Blue_26.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_26.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -556,6 +595,7 @@ Public Class Work_Site_2
     Private Sub pb_Blue_27_Click(sender As System.Object, e As System.EventArgs) Handles pb_Blue_27.Click
         If (CaseBlue) Then
             pb_Blue_27.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_27.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -571,6 +611,7 @@ Public Class Work_Site_2
     Private Sub pb_Red_1_Click(sender As System.Object, e As System.EventArgs) Handles pb_Red_1.Click
         If (CaseRed) Then
             pb_Red_1.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1

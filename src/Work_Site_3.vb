@@ -115,23 +115,23 @@ Public Class Work_Site_3
 
     ''' <summary>
     ''' All the block click handlers below share this shape. If the block's own colour flag is set,
-    ''' the block takes the coloured image, the hammer sound plays, and the tally grows. Otherwise
-    ''' the retry form opens, and neither the block nor the tally changes.
+    ''' the block takes the coloured image and is disabled, the hammer sound plays, and the tally
+    ''' grows. Otherwise the retry form opens, and neither the block nor the tally changes.
     ''' </summary>
     Private Sub pb_Grey_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_1.Click
         ' Each handler tests only its own colour's flag. That works because the list handler keeps
         ' just one flag True at a time.
         If CaseGrey = True Then
             pb_Grey_1.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_1.Enabled = False
             ' With AudioPlayMode.Background, Play returns at once, so the click handler does not
             ' wait for the sound to finish.
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             ' The win check happens in CorrectTimer_Tick, not here. With a 1 ms interval, the tick
             ' runs soon after this handler returns and the block's new image has been set.
             CorrectTimer.Start()
-            ' Nothing records which blocks are already coloured. A second matching click on the
-            ' same block adds one again, so the tally counts matching clicks rather than distinct
-            ' blocks.
+            ' The block was disabled above, so it takes no second click and the tally counts
+            ' distinct blocks.
             Correct = Correct + 1
         Else
             ' A wrong or missing colour only opens the retry form. There is no time or tally
@@ -143,6 +143,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_2.Click
         If CaseGrey = True Then
             pb_Grey_2.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -154,6 +155,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_3.Click
         If CaseGrey = True Then
             pb_Grey_3.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -165,6 +167,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_4.Click
         If CaseGrey = True Then
             pb_Grey_4.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -176,6 +179,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_5.Click
         If CaseGrey = True Then
             pb_Grey_5.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -187,6 +191,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_6.Click
         If CaseGrey = True Then
             pb_Grey_6.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -198,6 +203,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_7.Click
         If CaseGrey = True Then
             pb_Grey_7.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -209,6 +215,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_8.Click
         If CaseGrey = True Then
             pb_Grey_8.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_8.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -220,6 +227,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_9.Click
         If CaseGrey = True Then
             pb_Grey_9.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_9.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -231,6 +239,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_10.Click
         If CaseGrey = True Then
             pb_Grey_10.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_10.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -242,6 +251,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_11.Click
         If CaseGrey = True Then
             pb_Grey_11.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_11.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -253,6 +263,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_12.Click
         If CaseGrey = True Then
             pb_Grey_12.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_12.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -264,6 +275,7 @@ Public Class Work_Site_3
     Private Sub pb_Grey_13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_13.Click
         If CaseGrey = True Then
             pb_Grey_13.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_13.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -279,6 +291,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_1.Click
         If CaseGreen = True Then
             pb_Green_1.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -290,6 +303,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_2.Click
         If CaseGreen = True Then
             pb_Green_2.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -301,6 +315,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_3.Click
         If CaseGreen = True Then
             pb_Green_3.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -312,6 +327,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_4.Click
         If CaseGreen = True Then
             pb_Green_4.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -323,6 +339,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_5.Click
         If CaseGreen = True Then
             pb_Green_5.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -334,6 +351,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_6.Click
         If CaseGreen = True Then
             pb_Green_6.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -345,6 +363,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_7.Click
         If CaseGreen = True Then
             pb_Green_7.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -356,6 +375,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_8.Click
         If CaseGreen = True Then
             pb_Green_8.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_8.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -367,6 +387,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_9.Click
         If CaseGreen = True Then
             pb_Green_9.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_9.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -378,6 +399,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_10.Click
         If CaseGreen = True Then
             pb_Green_10.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_10.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -389,6 +411,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_11.Click
         If CaseGreen = True Then
             pb_Green_11.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_11.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -400,6 +423,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_12.Click
         If CaseGreen = True Then
             pb_Green_12.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_12.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -411,6 +435,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_13.Click
         If CaseGreen = True Then
             pb_Green_13.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_13.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -422,6 +447,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_14.Click
         If CaseGreen = True Then
             pb_Green_14.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_14.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -433,6 +459,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_15.Click
         If CaseGreen = True Then
             pb_Green_15.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_15.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -444,6 +471,7 @@ Public Class Work_Site_3
     Private Sub pb_Green_16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_16.Click
         If CaseGreen = True Then
             pb_Green_16.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_16.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -458,6 +486,7 @@ Public Class Work_Site_3
     Private Sub pb_Yellow_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_1.Click
         If CaseYellow = True Then
             pb_Yellow_1.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -469,6 +498,7 @@ Public Class Work_Site_3
     Private Sub pb_Yellow_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_2.Click
         If CaseYellow = True Then
             pb_Yellow_2.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -480,6 +510,7 @@ Public Class Work_Site_3
     Private Sub pb_Yellow_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_3.Click
         If CaseYellow = True Then
             pb_Yellow_3.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -491,6 +522,7 @@ Public Class Work_Site_3
     Private Sub pb_Yellow_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_4.Click
         If CaseYellow = True Then
             pb_Yellow_4.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -505,6 +537,7 @@ Public Class Work_Site_3
     Private Sub pb_Red_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Red_1.Click
         If CaseRed = True Then
             pb_Red_1.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -516,6 +549,7 @@ Public Class Work_Site_3
     Private Sub pb_Red_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Red_2.Click
         If CaseRed = True Then
             pb_Red_2.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -531,6 +565,7 @@ Public Class Work_Site_3
     Private Sub pb_Blue_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Blue_1.Click
         If CaseBlue = True Then
             pb_Blue_1.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -542,6 +577,7 @@ Public Class Work_Site_3
     Private Sub pb_Blue_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Blue_2.Click
         If CaseBlue = True Then
             pb_Blue_2.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -553,6 +589,7 @@ Public Class Work_Site_3
     Private Sub pb_Blue_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Blue_3.Click
         If CaseBlue = True Then
             pb_Blue_3.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -564,6 +601,7 @@ Public Class Work_Site_3
     Private Sub pb_Blue_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Blue_4.Click
         If CaseBlue = True Then
             pb_Blue_4.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -575,6 +613,7 @@ Public Class Work_Site_3
     Private Sub pb_Blue_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Blue_5.Click
         If CaseBlue = True Then
             pb_Blue_5.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1

@@ -112,12 +112,13 @@ Public Class Work_Site_4
 
     ''' <summary>
     ''' All placeholder handlers follow this pattern. Each checks the flag of its own colour. On a
-    ''' match it repaints the box with the coloured image, plays the hammer sound, wakes
-    ''' CorrectTimer and counts the click.
+    ''' match it repaints the box with the coloured image, disables it so that it counts once,
+    ''' plays the hammer sound, wakes CorrectTimer and counts the click.
     ''' </summary>
     Private Sub pb_Grey_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_1.Click
         If CaseGrey = True Then
             pb_Grey_1.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             ' Starting the timer moves the finishing check into CorrectTimer_Tick instead of
             ' running it inside the click. Calling Start on a timer that is already running leaves
@@ -135,6 +136,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_2.Click
         If CaseGrey = True Then
             pb_Grey_2.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -145,6 +147,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_3.Click
         If CaseGrey = True Then
             pb_Grey_3.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -155,6 +158,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_4.Click
         If CaseGrey = True Then
             pb_Grey_4.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -165,6 +169,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_5.Click
         If CaseGrey = True Then
             pb_Grey_5.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -175,6 +180,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_6.Click
         If CaseGrey = True Then
             pb_Grey_6.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -185,6 +191,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_7.Click
         If CaseGrey = True Then
             pb_Grey_7.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -195,6 +202,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_8.Click
         If CaseGrey = True Then
             pb_Grey_8.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_8.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -205,6 +213,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_9.Click
         If CaseGrey = True Then
             pb_Grey_9.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_9.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -215,6 +224,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_10.Click
         If CaseGrey = True Then
             pb_Grey_10.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_10.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -225,6 +235,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_11.Click
         If CaseGrey = True Then
             pb_Grey_11.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_11.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -235,6 +246,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_12.Click
         If CaseGrey = True Then
             pb_Grey_12.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_12.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -245,6 +257,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_13.Click
         If CaseGrey = True Then
             pb_Grey_13.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_13.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -255,6 +268,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_14.Click
         If CaseGrey = True Then
             pb_Grey_14.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_14.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -269,6 +283,7 @@ Public Class Work_Site_4
     Private Sub pb_Grey_15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Grey_15.Click
         If CaseGrey = True Then
             pb_Grey_15.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_15.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -285,6 +300,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_1.Click
         If CaseGreen = True Then
             pb_Green_1.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -295,6 +311,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_2.Click
         If CaseGreen = True Then
             pb_Green_2.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -305,6 +322,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_3.Click
         If CaseGreen = True Then
             pb_Green_3.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -315,6 +333,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_4.Click
         If CaseGreen = True Then
             pb_Green_4.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -325,6 +344,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_5.Click
         If CaseGreen = True Then
             pb_Green_5.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -335,6 +355,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_6.Click
         If CaseGreen = True Then
             pb_Green_6.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -345,6 +366,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_7.Click
         If CaseGreen = True Then
             pb_Green_7.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -355,6 +377,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_8.Click
         If CaseGreen = True Then
             pb_Green_8.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_8.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -365,6 +388,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_9.Click
         If CaseGreen = True Then
             pb_Green_9.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_9.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -375,6 +399,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_10.Click
         If CaseGreen = True Then
             pb_Green_10.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_10.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -385,6 +410,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_11.Click
         If CaseGreen = True Then
             pb_Green_11.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_11.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -395,6 +421,7 @@ Public Class Work_Site_4
     Private Sub pb_Green_12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_12.Click
         If CaseGreen = True Then
             pb_Green_12.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_12.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -410,6 +437,7 @@ Public Class Work_Site_4
     Private Sub pb_Yellow_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_1.Click
         If CaseYellow = True Then
             pb_Yellow_1.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -420,6 +448,7 @@ Public Class Work_Site_4
     Private Sub pb_Yellow_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_2.Click
         If CaseYellow = True Then
             pb_Yellow_2.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -430,6 +459,7 @@ Public Class Work_Site_4
     Private Sub pb_Yellow_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_3.Click
         If CaseYellow = True Then
             pb_Yellow_3.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -440,6 +470,7 @@ Public Class Work_Site_4
     Private Sub pb_Yellow_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_4.Click
         If CaseYellow = True Then
             pb_Yellow_4.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -450,6 +481,7 @@ Public Class Work_Site_4
     Private Sub pb_Yellow_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_5.Click
         If CaseYellow = True Then
             pb_Yellow_5.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -460,6 +492,7 @@ Public Class Work_Site_4
     Private Sub pb_Yellow_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_6.Click
         If CaseYellow = True Then
             pb_Yellow_6.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -470,6 +503,7 @@ Public Class Work_Site_4
     Private Sub pb_Yellow_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Yellow_7.Click
         If CaseYellow = True Then
             pb_Yellow_7.BackgroundImage = My.Resources.Block_Yellow_Colored
+            pb_Yellow_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -485,6 +519,7 @@ Public Class Work_Site_4
     Private Sub pb_Purple_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_1.Click
         If CasePurple = True Then
             pb_Purple_1.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -495,6 +530,7 @@ Public Class Work_Site_4
     Private Sub pb_Purple_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_2.Click
         If CasePurple = True Then
             pb_Purple_2.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -505,6 +541,7 @@ Public Class Work_Site_4
     Private Sub pb_Purple_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_3.Click
         If CasePurple = True Then
             pb_Purple_3.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -515,6 +552,7 @@ Public Class Work_Site_4
     Private Sub pb_Purple_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_4.Click
         If CasePurple = True Then
             pb_Purple_4.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
@@ -525,6 +563,7 @@ Public Class Work_Site_4
     Private Sub pb_Purple_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Purple_5.Click
         If CasePurple = True Then
             pb_Purple_5.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1

@@ -108,8 +108,8 @@ Public Class Work_Site_5
 
     ''' <summary>
     ''' Every tile handler below has this same shape. They differ only in the picture box they
-    ''' recolour and the flag they test, and each updates its own named control rather than going
-    ''' through sender.
+    ''' recolour, disable and count once, and the flag they test, and each updates its own named
+    ''' control rather than going through sender.
     ''' </summary>
     Private Sub pb_Green_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Green_1.Click
 
@@ -117,6 +117,7 @@ Public Class Work_Site_5
         ' yet, falls to the else branch.
         If CaseGreen Then
             pb_Green_1.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             ' The completion check lives in CorrectTimer_Tick rather than here. Starting the 1 ms
             ' timer hands control to that tick shortly after this handler returns, by which time
@@ -135,6 +136,7 @@ Public Class Work_Site_5
 
         If CaseGreen Then
             pb_Green_2.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -148,6 +150,7 @@ Public Class Work_Site_5
 
         If CaseGreen Then
             pb_Green_3.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -161,6 +164,7 @@ Public Class Work_Site_5
 
         If CaseGreen Then
             pb_Green_4.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -174,6 +178,7 @@ Public Class Work_Site_5
 
         If CaseGreen Then
             pb_Green_5.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -187,6 +192,7 @@ Public Class Work_Site_5
 
         If CaseGreen Then
             pb_Green_6.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -200,6 +206,7 @@ Public Class Work_Site_5
 
         If CaseGreen Then
             pb_Green_7.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -213,6 +220,7 @@ Public Class Work_Site_5
 
         If CaseGreen Then
             pb_Green_8.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_8.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -226,6 +234,7 @@ Public Class Work_Site_5
 
         If CaseGreen Then
             pb_Green_9.BackgroundImage = My.Resources.Block_Green_Colored
+            pb_Green_9.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -239,6 +248,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_1.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -252,6 +262,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_2.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -265,6 +276,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_3.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -278,6 +290,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_4.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -291,6 +304,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_5.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -304,6 +318,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_6.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -317,6 +332,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_7.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -330,6 +346,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_8.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_8.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -343,6 +360,7 @@ Public Class Work_Site_5
 
         If CaseGrey Then
             pb_Grey_9.BackgroundImage = My.Resources.Block_Grey_Colored
+            pb_Grey_9.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -359,6 +377,7 @@ Public Class Work_Site_5
 
         If CaseBlue Then
             pb_Blue_1.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -372,6 +391,7 @@ Public Class Work_Site_5
 
         If CaseBlue Then
             pb_Blue_2.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -385,6 +405,7 @@ Public Class Work_Site_5
 
         If CaseBlue Then
             pb_Blue_3.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -398,6 +419,7 @@ Public Class Work_Site_5
 
         If CaseBlue Then
             pb_Blue_4.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -411,6 +433,7 @@ Public Class Work_Site_5
 
         If CaseBlue Then
             pb_Blue_5.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_5.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -424,6 +447,7 @@ Public Class Work_Site_5
 
         If CaseBlue Then
             pb_Blue_6.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_6.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -437,6 +461,7 @@ Public Class Work_Site_5
 
         If CaseBlue Then
             pb_Blue_7.BackgroundImage = My.Resources.Block_Blue_Colored
+            pb_Blue_7.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -454,6 +479,7 @@ Public Class Work_Site_5
 
         If CasePurple Then
             pb_Purple_1.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -467,6 +493,7 @@ Public Class Work_Site_5
 
         If CasePurple Then
             pb_Purple_2.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -480,6 +507,7 @@ Public Class Work_Site_5
 
         If CasePurple Then
             pb_Purple_3.BackgroundImage = My.Resources.Block_Purple_Colored
+            pb_Purple_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -493,6 +521,7 @@ Public Class Work_Site_5
 
         If CaseRed Then
             pb_Red_1.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_1.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -506,6 +535,7 @@ Public Class Work_Site_5
 
         If CaseRed Then
             pb_Red_2.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_2.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -519,6 +549,7 @@ Public Class Work_Site_5
 
         If CaseRed Then
             pb_Red_3.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_3.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1
@@ -532,6 +563,7 @@ Public Class Work_Site_5
 
         If CaseRed Then
             pb_Red_4.BackgroundImage = My.Resources.Block_Red_Colored
+            pb_Red_4.Enabled = False
             My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct = Correct + 1

@@ -20,9 +20,9 @@ Public Class WorkSiteTests
         list.SelectedIndex = list.Items.IndexOf(item)
     End Sub
 
-    ''' <summary>Clicks a block, then lets CorrectTimer tick once if the click started it.</summary>
+    ''' <summary>Clicks a block (a disabled one takes no click), then lets CorrectTimer tick once if the click started it.</summary>
     Private Shared Sub Hit(ByVal site As Form, ByVal block As PictureBox)
-        Raise(block, "OnClick")
+        If block.Enabled Then Raise(block, "OnClick")
         Dim check = Timer(site, "CorrectTimer")
         If check.Enabled Then Raise(check, "OnTick")
     End Sub
@@ -87,6 +87,9 @@ Public Class WorkSiteTests
             Hit(site, block)
             Assert.Equal(Coloured(Colour(block)), Pixel(block.BackgroundImage))
         Next
+        ' A coloured block counts once.
+        Choose(site, Colour(all(0)))
+        Hit(site, all(0))
         Assert.False(site.IsDisposed)
         Assert.False(noticed)
 
