@@ -403,6 +403,8 @@ Public Class Work_Site_1
                 CorrectTimer.Stop()
                 My.Computer.Audio.Play(My.Resources.Cheers, AudioPlayMode.Background)
                 Job_Completed.Show()
+                ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+                My.Application.DoEvents()
                 ' Sleep blocks the UI thread for 3000 ms while Job_Completed is shown. No other
                 ' event on this form, including timer ticks and clicks, is handled until it
                 ' returns.
@@ -430,6 +432,8 @@ Public Class Work_Site_1
             lbl_Time.Text = "00:00"
             My.Computer.Audio.Play(My.Resources.game_over, AudioPlayMode.Background)
             Times_Up.Show()
+            ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+            My.Application.DoEvents()
             ' The same blocking wait as the completion path: the form does not respond while
             ' Times_Up is shown.
             Threading.Thread.Sleep(3000)

@@ -758,8 +758,10 @@ Public Class Work_Site_2
                 CorrectTimer.Stop()
                 My.Computer.Audio.Play(My.Resources.Cheers, AudioPlayMode.Background)
                 Job_Completed.Show()
+                ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+                My.Application.DoEvents()
                 ' Sleeping on the UI thread blocks this form, and every other form, for three
-                ' seconds while Job_Completed is meant to be on screen. Then that form is closed
+                ' seconds while Job_Completed is on screen. Then that form is closed
                 ' and the next work order opens.
                 Thread.Sleep(3000)
                 Job_Completed.Close()
@@ -787,6 +789,8 @@ Public Class Work_Site_2
             lbl_Time.Text = "00:00"
             My.Computer.Audio.Play(My.Resources.game_over, AudioPlayMode.Background)
             Times_Up.Show()
+            ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+            My.Application.DoEvents()
             ' Same blocking three-second pause as the completion path, with Times_Up in place of
             ' Job_Completed.
             Thread.Sleep(3000)

@@ -764,6 +764,8 @@ Public Class Work_Site_3
                 CorrectTimer.Stop()
                 My.Computer.Audio.Play(My.Resources.Cheers, AudioPlayMode.Background)
                 Job_Completed.Show()
+                ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+                My.Application.DoEvents()
                 ' Thread.Sleep pauses this UI thread for 3000 ms while the completion form is
                 ' open. No other tick or click on this form is handled until it returns.
                 Thread.Sleep(3000)
@@ -795,6 +797,8 @@ Public Class Work_Site_3
             lbl_Time.Text = ("00:00")
             My.Computer.Audio.Play(My.Resources.game_over, AudioPlayMode.Background)
             Times_Up.Show()
+            ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+            My.Application.DoEvents()
             ' As on the win path, this pauses the UI thread for three seconds while the times-up
             ' form is shown.
             Thread.Sleep(3000)

@@ -708,6 +708,8 @@ Public Class Work_Site_4
                 ' shown and the thread sleeps.
                 My.Computer.Audio.Play(My.Resources.Cheers, Microsoft.VisualBasic.AudioPlayMode.Background)
                 Job_Completed.Show()
+                ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+                My.Application.DoEvents()
                 ' Sleep holds the UI thread for 3000 ms, keeping Job_Completed up for three
                 ' seconds before it is closed. No events on this form are handled during the wait.
                 System.Threading.Thread.Sleep(3000)
@@ -736,6 +738,8 @@ Public Class Work_Site_4
             ' thread sleeps.
             My.Computer.Audio.Play(My.Resources.game_over, Microsoft.VisualBasic.AudioPlayMode.Background)
             Times_Up.Show()
+            ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+            My.Application.DoEvents()
             ' Same 3000 ms blocking pause as the completion path, holding Times_Up on screen
             ' before returning to Form1.
             System.Threading.Thread.Sleep(3000)

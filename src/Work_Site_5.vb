@@ -686,6 +686,8 @@ Public Class Work_Site_5
                 ' are being shown.
                 My.Computer.Audio.Play(My.Resources.Cheers, AudioPlayMode.Background)
                 Job_Completed.Show()
+                ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+                My.Application.DoEvents()
                 ' Sleep runs on the UI thread. It holds Job_Completed on screen for three seconds
                 ' before that form is closed and Game_Completed takes over.
                 Thread.Sleep(3000)
@@ -714,6 +716,8 @@ Public Class Work_Site_5
             ' Times_Up stays up for three seconds on the UI thread. Then the player goes back to
             ' Form1 and this round's form is closed.
             Times_Up.Show()
+            ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
+            My.Application.DoEvents()
             Thread.Sleep(3000)
             Times_Up.Close()
             Form1.Show()

@@ -78,7 +78,7 @@ Public Class WorkSiteTests
         Dim site = Show("Work_Site_" & n)
         Dim notice = MyProject.Forms.Job_Completed
         Dim noticed = False
-        AddHandler notice.Load, Sub() noticed = True
+        AddHandler notice.Paint, Sub() noticed = True
         Dim all = Blocks(site)
         Assert.Equal(count, all.Count)
 
@@ -111,7 +111,7 @@ Public Class WorkSiteTests
         Dim site = Show("Work_Site_" & n)
         Dim notice = MyProject.Forms.Times_Up
         Dim noticed = False
-        AddHandler notice.Load, Sub() noticed = True
+        AddHandler notice.Paint, Sub() noticed = True
         Dim clock = Timer(site, "WorkTimer")
         Assert.True(clock.Enabled)
 
