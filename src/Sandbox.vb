@@ -318,10 +318,9 @@ Public Class Sandbox
     End Sub
 
     ''' <summary>
-    ''' The Handles clause, not the method name, ties this handler to btn_Main_Menu, so the label's
-    ''' click works regardless of what the method is called.
+    ''' btn_Main_Menu is a Label that acts as a button and returns to the main menu.
     ''' </summary>
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Main_Menu.Click
+    Private Sub btn_Main_Menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Main_Menu.Click
         ' Form1 is reached through its default instance and shown before this form closes, so a
         ' window stays on screen throughout the switch.
         Form1.Show()
