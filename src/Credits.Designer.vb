@@ -33,7 +33,7 @@ Partial Class Credits
         Me.Label8 = New System.Windows.Forms.Label
         Me.Label9 = New System.Windows.Forms.Label
         Me.Label10 = New System.Windows.Forms.Label
-        Me.Label11 = New System.Windows.Forms.Label
+        Me.btn_Main_Menu = New System.Windows.Forms.Label
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -146,17 +146,17 @@ Partial Class Credits
         Me.Label10.TabIndex = 131
         Me.Label10.Text = "www.novastudio.example"
         '
-        'Label11
+        'btn_Main_Menu
         '
-        Me.Label11.AutoSize = True
-        Me.Label11.BackColor = System.Drawing.Color.Yellow
-        Me.Label11.Font = New System.Drawing.Font("Arial Narrow", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label11.ForeColor = System.Drawing.Color.Black
-        Me.Label11.Location = New System.Drawing.Point(435, 584)
-        Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(149, 37)
-        Me.Label11.TabIndex = 132
-        Me.Label11.Text = "Main Menu"
+        Me.btn_Main_Menu.AutoSize = True
+        Me.btn_Main_Menu.BackColor = System.Drawing.Color.Yellow
+        Me.btn_Main_Menu.Font = New System.Drawing.Font("Arial Narrow", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_Main_Menu.ForeColor = System.Drawing.Color.Black
+        Me.btn_Main_Menu.Location = New System.Drawing.Point(435, 584)
+        Me.btn_Main_Menu.Name = "btn_Main_Menu"
+        Me.btn_Main_Menu.Size = New System.Drawing.Size(149, 37)
+        Me.btn_Main_Menu.TabIndex = 132
+        Me.btn_Main_Menu.Text = "Main Menu"
         '
         'Credits
         '
@@ -164,7 +164,7 @@ Partial Class Credits
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(1018, 744)
-        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.btn_Main_Menu)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Label8)
@@ -195,5 +195,5 @@ Partial Class Credits
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents btn_Main_Menu As System.Windows.Forms.Label
 End Class

@@ -11,7 +11,7 @@ Public Class Credits
     End Sub
 
 
-    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
+    Private Sub btn_Main_Menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Main_Menu.Click
         Form1.Show()
         Me.Close()
     End Sub

@@ -51,7 +51,7 @@ Public Class MenuTests
     End Sub
 
     <Theory>
-    <InlineData("Credits", "Label11", GetType(Form1))>
+    <InlineData("Credits", "btn_Main_Menu", GetType(Form1))>
     <InlineData("Game_Completed", "btn_Credits", GetType(Credits))>
     <InlineData("Try_Again", "btn_OK", Nothing)>
     Public Sub Notice_LabelClosesItAndOpensTheNextScreen(ByVal notice As String, ByVal label As String, ByVal nextScreen As Type)
