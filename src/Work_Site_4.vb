@@ -1,10 +1,4 @@
-#Region "Imports Directives"
 Imports System.Threading
-Imports System
-Imports Microsoft
-Imports VB = Microsoft.VisualBasic
-Imports Microsoft.Win32
-#End Region
 
 ''' <summary>
 ''' Form for one timed level. A colour picked in lb_Blocks sets one of six flags, and each
@@ -52,7 +46,7 @@ Public Class Work_Site_4
                 ' Block_Brush is only a preview of the chosen colour. The placeholder handlers
                 ' never look at it; only the flags decide whether a click matches.
                 Block_Brush.BackgroundImage = My.Resources.Block_Red_Colored
-                My.Computer.Audio.Play(My.Resources.Button, Microsoft.VisualBasic.AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Button, AudioPlayMode.Background)
                 ' Every branch writes all six flags so the previous colour is always cleared. A
                 ' new colour branch must do the same, or two placeholder groups would accept
                 ' clicks at once.
@@ -64,7 +58,7 @@ Public Class Work_Site_4
                 CasePurple = False
             Case 1
                 Block_Brush.BackgroundImage = My.Resources.Block_Green_Colored
-                My.Computer.Audio.Play(My.Resources.Button, Microsoft.VisualBasic.AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Button, AudioPlayMode.Background)
                 CaseRed = False
                 CaseGreen = True
                 CaseGrey = False
@@ -73,7 +67,7 @@ Public Class Work_Site_4
                 CasePurple = False
             Case 2
                 Block_Brush.BackgroundImage = My.Resources.Block_Grey_Colored
-                My.Computer.Audio.Play(My.Resources.Button, Microsoft.VisualBasic.AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Button, AudioPlayMode.Background)
                 CaseRed = False
                 CaseGreen = False
                 CaseGrey = True
@@ -82,7 +76,7 @@ Public Class Work_Site_4
                 CasePurple = False
             Case 3
                 Block_Brush.BackgroundImage = My.Resources.Block_Yellow_Colored
-                My.Computer.Audio.Play(My.Resources.Button, Microsoft.VisualBasic.AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Button, AudioPlayMode.Background)
                 CaseRed = False
                 CaseGreen = False
                 CaseGrey = False
@@ -91,7 +85,7 @@ Public Class Work_Site_4
                 CasePurple = False
             Case 4
                 Block_Brush.BackgroundImage = My.Resources.Block_Blue_Colored
-                My.Computer.Audio.Play(My.Resources.Button, Microsoft.VisualBasic.AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Button, AudioPlayMode.Background)
                 CaseRed = False
                 CaseGreen = False
                 CaseGrey = False
@@ -100,7 +94,7 @@ Public Class Work_Site_4
                 CasePurple = False
             Case 5
                 Block_Brush.BackgroundImage = My.Resources.Block_Purple_Colored
-                My.Computer.Audio.Play(My.Resources.Button, Microsoft.VisualBasic.AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Button, AudioPlayMode.Background)
                 CaseRed = False
                 CaseGreen = False
                 CaseGrey = False
@@ -119,7 +113,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_1.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_1.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             ' Starting the timer moves the finishing check into CorrectTimer_Tick instead of
             ' running it inside the click. Calling Start on a timer that is already running leaves
             ' it running.
@@ -137,7 +131,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_2.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_2.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -148,7 +142,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_3.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_3.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -159,7 +153,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_4.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_4.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -170,7 +164,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_5.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_5.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -181,7 +175,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_6.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_6.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -192,7 +186,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_7.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_7.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -203,7 +197,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_8.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_8.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -214,7 +208,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_9.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_9.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -225,7 +219,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_10.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_10.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -236,7 +230,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_11.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_11.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -247,7 +241,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_12.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_12.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -258,7 +252,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_13.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_13.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -269,7 +263,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_14.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_14.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -284,7 +278,7 @@ Public Class Work_Site_4
         If CaseGrey = True Then
             pb_Grey_15.BackgroundImage = My.Resources.Block_Grey_Colored
             pb_Grey_15.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -301,7 +295,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_1.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_1.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -312,7 +306,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_2.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_2.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -323,7 +317,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_3.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_3.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -334,7 +328,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_4.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_4.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -345,7 +339,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_5.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_5.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -356,7 +350,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_6.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_6.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -367,7 +361,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_7.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_7.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -378,7 +372,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_8.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_8.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -389,7 +383,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_9.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_9.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -400,7 +394,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_10.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_10.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -411,7 +405,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_11.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_11.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -422,7 +416,7 @@ Public Class Work_Site_4
         If CaseGreen = True Then
             pb_Green_12.BackgroundImage = My.Resources.Block_Green_Colored
             pb_Green_12.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -438,7 +432,7 @@ Public Class Work_Site_4
         If CaseYellow = True Then
             pb_Yellow_1.BackgroundImage = My.Resources.Block_Yellow_Colored
             pb_Yellow_1.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -449,7 +443,7 @@ Public Class Work_Site_4
         If CaseYellow = True Then
             pb_Yellow_2.BackgroundImage = My.Resources.Block_Yellow_Colored
             pb_Yellow_2.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -460,7 +454,7 @@ Public Class Work_Site_4
         If CaseYellow = True Then
             pb_Yellow_3.BackgroundImage = My.Resources.Block_Yellow_Colored
             pb_Yellow_3.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -471,7 +465,7 @@ Public Class Work_Site_4
         If CaseYellow = True Then
             pb_Yellow_4.BackgroundImage = My.Resources.Block_Yellow_Colored
             pb_Yellow_4.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -482,7 +476,7 @@ Public Class Work_Site_4
         If CaseYellow = True Then
             pb_Yellow_5.BackgroundImage = My.Resources.Block_Yellow_Colored
             pb_Yellow_5.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -493,7 +487,7 @@ Public Class Work_Site_4
         If CaseYellow = True Then
             pb_Yellow_6.BackgroundImage = My.Resources.Block_Yellow_Colored
             pb_Yellow_6.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -504,7 +498,7 @@ Public Class Work_Site_4
         If CaseYellow = True Then
             pb_Yellow_7.BackgroundImage = My.Resources.Block_Yellow_Colored
             pb_Yellow_7.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -520,7 +514,7 @@ Public Class Work_Site_4
         If CasePurple = True Then
             pb_Purple_1.BackgroundImage = My.Resources.Block_Purple_Colored
             pb_Purple_1.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -531,7 +525,7 @@ Public Class Work_Site_4
         If CasePurple = True Then
             pb_Purple_2.BackgroundImage = My.Resources.Block_Purple_Colored
             pb_Purple_2.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -542,7 +536,7 @@ Public Class Work_Site_4
         If CasePurple = True Then
             pb_Purple_3.BackgroundImage = My.Resources.Block_Purple_Colored
             pb_Purple_3.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -553,7 +547,7 @@ Public Class Work_Site_4
         If CasePurple = True Then
             pb_Purple_4.BackgroundImage = My.Resources.Block_Purple_Colored
             pb_Purple_4.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -564,7 +558,7 @@ Public Class Work_Site_4
         If CasePurple = True Then
             pb_Purple_5.BackgroundImage = My.Resources.Block_Purple_Colored
             pb_Purple_5.Enabled = False
-            My.Computer.Audio.Play(My.Resources.hammering, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.hammering, AudioPlayMode.Background)
             CorrectTimer.Start()
             Correct += 1
         Else
@@ -706,13 +700,13 @@ Public Class Work_Site_4
                 CorrectTimer.Stop()
                 ' Background play returns at once, so the cheering runs while Job_Completed is
                 ' shown and the thread sleeps.
-                My.Computer.Audio.Play(My.Resources.Cheers, Microsoft.VisualBasic.AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Cheers, AudioPlayMode.Background)
                 Job_Completed.Show()
                 ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
                 My.Application.DoEvents()
                 ' Sleep holds the UI thread for 3000 ms, keeping Job_Completed up for three
                 ' seconds before it is closed. No events on this form are handled during the wait.
-                System.Threading.Thread.Sleep(3000)
+                Thread.Sleep(3000)
                 Job_Completed.Close()
                 ' The next level is shown before this form closes, so one window stays open
                 ' throughout the switch.
@@ -736,13 +730,13 @@ Public Class Work_Site_4
             lbl_Time.Text = "00:00"
             ' Background play lets the game-over sound continue while Times_Up is shown and the
             ' thread sleeps.
-            My.Computer.Audio.Play(My.Resources.game_over, Microsoft.VisualBasic.AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.game_over, AudioPlayMode.Background)
             Times_Up.Show()
             ' DoEvents lets the notice paint now; nothing is painted while the thread sleeps.
             My.Application.DoEvents()
             ' Same 3000 ms blocking pause as the completion path, holding Times_Up on screen
             ' before returning to Form1.
-            System.Threading.Thread.Sleep(3000)
+            Thread.Sleep(3000)
             Times_Up.Close()
             Form1.Show()
             Me.Close()
@@ -764,19 +758,19 @@ Public Class Work_Site_4
     ''' count toward Correct or lead to Try_Again.
     ''' </summary>
     Private Sub pb_Tractor_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Tractor.MouseEnter
-        My.Computer.Audio.Play(My.Resources.Tractor_Idle, Microsoft.VisualBasic.AudioPlayMode.Background)
+        My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
     End Sub
     ''' <summary>
     ''' The mixer picture reuses the Tractor_Idle sound resource, not a sound of its own.
     ''' </summary>
     Private Sub pb_Mixer_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Mixer.MouseEnter
-        My.Computer.Audio.Play(My.Resources.Tractor_Idle, Microsoft.VisualBasic.AudioPlayMode.Background)
+        My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
     End Sub
     ''' <summary>
     ''' The backhoe is the only vehicle with its own idle sound, Backhoe_Idle.
     ''' </summary>
     Private Sub pb_Backhoe_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Backhoe.MouseEnter
-        My.Computer.Audio.Play(My.Resources.Backhoe_Idle, Microsoft.VisualBasic.AudioPlayMode.Background)
+        My.Computer.Audio.Play(My.Resources.Backhoe_Idle, AudioPlayMode.Background)
     End Sub
     ''' <summary>
     ''' Leaves the level at any time by showing Form1 and then closing this form. Correct and
